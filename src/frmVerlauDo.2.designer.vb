@@ -1,0 +1,4 @@
+Partial Class frmVerlauDo
+    Inherits System.Windows.Forms.Form
+
+End Class

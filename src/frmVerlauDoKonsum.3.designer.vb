@@ -1,0 +1,51 @@
+Partial Class frmVerlauDoKonsum
+    Inherits System.Windows.Forms.Form
+
+    Friend WithEvents tb20em_4c As System.Windows.Forms.TextBox
+    Friend WithEvents tb20em_4b As System.Windows.Forms.TextBox
+    Friend WithEvents tb20em_4 As System.Windows.Forms.TextBox
+    Friend WithEvents tb20em_3 As System.Windows.Forms.TextBox
+    Friend WithEvents tb20em_1 As System.Windows.Forms.TextBox
+    Friend WithEvents cmdExit As System.Windows.Forms.Button
+    Friend WithEvents cmdOK As System.Windows.Forms.Button
+    Friend WithEvents cmd18bsetE As System.Windows.Forms.Button
+    Friend WithEvents cmd18bsetNE As System.Windows.Forms.Button
+    Friend WithEvents cmd19bsetE As System.Windows.Forms.Button
+    Friend WithEvents cmd19bsetNE As System.Windows.Forms.Button
+    Friend WithEvents cmd20bmsetE As System.Windows.Forms.Button
+    Friend WithEvents cmd20bmsetNE As System.Windows.Forms.Button
+    Friend WithEvents cmd20bsetE As System.Windows.Forms.Button
+    Friend WithEvents cmd20bsetNE As System.Windows.Forms.Button
+    Friend WithEvents cmd18esetE As System.Windows.Forms.Button
+    Friend WithEvents cmd18esetNE As System.Windows.Forms.Button
+    Friend WithEvents cmd19esetE As System.Windows.Forms.Button
+    Friend WithEvents cmd19esetNE As System.Windows.Forms.Button
+    Friend WithEvents cmd20emsetE As System.Windows.Forms.Button
+    Friend WithEvents cmd20emsetNE As System.Windows.Forms.Button
+    Friend WithEvents cmd20esetE As System.Windows.Forms.Button
+    Friend WithEvents cmd20esetNE As System.Windows.Forms.Button
+    Public WithEvents tb20b_2 As System.Windows.Forms.TextBox
+    Public WithEvents tb20e_2 As System.Windows.Forms.TextBox
+    Friend WithEvents cmdAlkBsetNE As System.Windows.Forms.Button
+    Friend WithEvents cmdAlkEsetNE As System.Windows.Forms.Button
+    Friend WithEvents tb18b_1 As System.Windows.Forms.TextBox
+    Friend WithEvents tb18b_2 As System.Windows.Forms.TextBox
+    Friend WithEvents tb18b_3 As System.Windows.Forms.TextBox
+    Friend WithEvents tb18b_4 As System.Windows.Forms.TextBox
+    Friend WithEvents tb18b_5 As System.Windows.Forms.TextBox
+    Friend WithEvents tb18b_6 As System.Windows.Forms.TextBox
+    Friend WithEvents tb18b_12 As System.Windows.Forms.TextBox
+    Friend WithEvents tb18b_11 As System.Windows.Forms.TextBox
+    Friend WithEvents tb18b_10 As System.Windows.Forms.TextBox
+    Friend WithEvents tb18b_9 As System.Windows.Forms.TextBox
+    Friend WithEvents tb18b_8 As System.Windows.Forms.TextBox
+    Friend WithEvents tb18b_7 As System.Windows.Forms.TextBox
+    Friend WithEvents tb18b_13 As System.Windows.Forms.TextBox
+    Friend WithEvents tb18b_4e As System.Windows.Forms.TextBox
+    Friend WithEvents tb18b_4d As System.Windows.Forms.TextBox
+    Friend WithEvents tb18b_4c As System.Windows.Forms.TextBox
+    Friend WithEvents tb18b_4b As System.Windows.Forms.TextBox
+    Friend WithEvents tb18e_4d As System.Windows.Forms.TextBox
+    Friend WithEvents tb18e_4c As System.Windows.Forms.TextBox
+    Friend WithEvents tb18e_4b As System.Windows.Forms.TextBox
+End Class
