@@ -54,92 +54,90 @@ Public Class frmDiagnosen
         ' not-collected flag. 494-499 are block G in the same order, and 500-505 are the other
         ' diagnoses.
         Dim i As Integer = 476
-        With moMain
 
 
             i += 0
-            combo21b.Text = .bEtr(i)
+            combo21b.Text = bEtr(i)
             i += 1
-            combo21e.Text = .bEtr(i)
+            combo21e.Text = bEtr(i)
             i += 1
-            combo21b_1.Text = .bEtr(i)
+            combo21b_1.Text = bEtr(i)
             i += 1
-            combo21e_1.Text = .bEtr(i)
+            combo21e_1.Text = bEtr(i)
             i += 1
-            combo21b_2.Text = .bEtr(i)
+            combo21b_2.Text = bEtr(i)
             i += 1
-            combo21e_2.Text = .bEtr(i)
+            combo21e_2.Text = bEtr(i)
             i += 1
-            combo22b.Text = .bEtr(i)
+            combo22b.Text = bEtr(i)
             i += 1
-            combo22e.Text = .bEtr(i)
+            combo22e.Text = bEtr(i)
             i += 1
-            combo22b_1.Text = .bEtr(i)
+            combo22b_1.Text = bEtr(i)
             i += 1
-            combo22e_1.Text = .bEtr(i)
+            combo22e_1.Text = bEtr(i)
             i += 1
-            combo22b_2.Text = .bEtr(i)
+            combo22b_2.Text = bEtr(i)
             i += 1
-            combo22e_2.Text = .bEtr(i)
+            combo22e_2.Text = bEtr(i)
 
             i += 1
-            tb79_2a.Text = .bEtr(i)
+            tb79_2a.Text = bEtr(i)
             i += 1
-            tb79_2b.Text = .bEtr(i)
+            tb79_2b.Text = bEtr(i)
             i += 1
-            tb79_2c.Text = .bEtr(i)
+            tb79_2c.Text = bEtr(i)
             i += 1
-            tb79_2d.Text = .bEtr(i)
+            tb79_2d.Text = bEtr(i)
 
             i += 1
             ' The checkbox is loaded after the four text boxes. Any non-empty box unchecks it in
             ' TextChanged, so loading it earlier would lose a stored tick.
-            .setCB(cb79_2e, .bEtr(i))
+            setCB(cb79_2e, bEtr(i))
             i += 1
             ' "1" means "nicht erhoben". The handler hides cmd79_2setNE and shows the cmd79_2setE
             ' overlay, which covers the code boxes. Any other value shows the block as collected.
-            If .bEtr(i) = "1" Then
+            If bEtr(i) = "1" Then
                 cmd79_2setNE_Click(Nothing, Nothing)
             Else
                 cmd79_2setE_Click(Nothing, Nothing)
             End If
 
             i += 1
-            tb79_3a.Text = .bEtr(i)
+            tb79_3a.Text = bEtr(i)
             i += 1
-            tb79_3b.Text = .bEtr(i)
+            tb79_3b.Text = bEtr(i)
             i += 1
-            tb79_3c.Text = .bEtr(i)
+            tb79_3c.Text = bEtr(i)
             i += 1
-            tb79_3d.Text = .bEtr(i)
+            tb79_3d.Text = bEtr(i)
 
             i += 1
-            .setCB(cb79_3e, .bEtr(i))
+            setCB(cb79_3e, bEtr(i))
             i += 1
-            If .bEtr(i) = "1" Then
+            If bEtr(i) = "1" Then
                 cmd79_3setNE_Click(Nothing, Nothing)
             Else
                 cmd79_3setE_Click(Nothing, Nothing)
             End If
 
             i += 1
-            tb79_4a.Text = .bEtr(i)
+            tb79_4a.Text = bEtr(i)
             i += 1
-            tb79_4b.Text = .bEtr(i)
+            tb79_4b.Text = bEtr(i)
             i += 1
-            tb79_4c.Text = .bEtr(i)
+            tb79_4c.Text = bEtr(i)
             i += 1
-            tb79_4d.Text = .bEtr(i)
+            tb79_4d.Text = bEtr(i)
 
             i += 1
-            .setCB(cb79_4e, .bEtr(i))
+            setCB(cb79_4e, bEtr(i))
             i += 1
-            If .bEtr(i) = "1" Then
+            If bEtr(i) = "1" Then
                 cmd79_4setNE_Click(Nothing, Nothing)
             Else
                 cmd79_4setE_Click(Nothing, Nothing)
             End If
-        End With
 
     End Sub
 
@@ -148,98 +146,96 @@ Public Class frmDiagnosen
         ' silently writes into a neighbouring field.
         Dim i As Integer = 476
         Dim j As Integer
-        With moMain
             i += 0
-            .bEtr(i) = combo21b.Text
+            bEtr(i) = combo21b.Text
             i += 1
-            .bEtr(i) = combo21e.Text
+            bEtr(i) = combo21e.Text
             i += 1
-            .bEtr(i) = combo21b_1.Text
+            bEtr(i) = combo21b_1.Text
             i += 1
-            .bEtr(i) = combo21e_1.Text
+            bEtr(i) = combo21e_1.Text
             i += 1
-            .bEtr(i) = combo21b_2.Text
+            bEtr(i) = combo21b_2.Text
             i += 1
-            .bEtr(i) = combo21e_2.Text
+            bEtr(i) = combo21e_2.Text
             i += 1
-            .bEtr(i) = combo22b.Text
+            bEtr(i) = combo22b.Text
             i += 1
-            .bEtr(i) = combo22e.Text
+            bEtr(i) = combo22e.Text
             i += 1
-            .bEtr(i) = combo22b_1.Text
+            bEtr(i) = combo22b_1.Text
             i += 1
-            .bEtr(i) = combo22e_1.Text
+            bEtr(i) = combo22e_1.Text
             i += 1
-            .bEtr(i) = combo22b_2.Text
+            bEtr(i) = combo22b_2.Text
 
             i += 1
-            .bEtr(i) = combo22e_2.Text
+            bEtr(i) = combo22e_2.Text
             i += 1
-            .bEtr(i) = tb79_2a.Text
+            bEtr(i) = tb79_2a.Text
             i += 1
-            .bEtr(i) = tb79_2b.Text
+            bEtr(i) = tb79_2b.Text
             i += 1
-            .bEtr(i) = tb79_2c.Text
+            bEtr(i) = tb79_2c.Text
             i += 1
-            .bEtr(i) = tb79_2d.Text
+            bEtr(i) = tb79_2d.Text
 
             i += 1
-            .bEtr(i) = .getCB(cb79_2e)
+            bEtr(i) = getCB(cb79_2e)
             i += 1
             ' The visible overlay is the only record that the block was marked not collected.
             If cmd79_2setE.Visible Then
-                .bEtr(i) = "1"
+                bEtr(i) = "1"
                 ' This blanks the five slots before the flag. Example: flag at 493 clears 488-492,
                 ' the four codes and the checkbox. Codes typed before the block was marked are
                 ' never stored.
                 For j = 1 To 5
-                    .bEtr(i - j) = ""
+                    bEtr(i - j) = ""
                 Next
             Else
-                .bEtr(i) = ""
+                bEtr(i) = ""
             End If
 
             i += 1
-            .bEtr(i) = tb79_3a.Text
+            bEtr(i) = tb79_3a.Text
             i += 1
-            .bEtr(i) = tb79_3b.Text
+            bEtr(i) = tb79_3b.Text
             i += 1
-            .bEtr(i) = tb79_3c.Text
+            bEtr(i) = tb79_3c.Text
             i += 1
-            .bEtr(i) = tb79_3d.Text
+            bEtr(i) = tb79_3d.Text
 
             i += 1
-            .bEtr(i) = .getCB(cb79_3e)
+            bEtr(i) = getCB(cb79_3e)
             i += 1
             If cmd79_3setE.Visible Then
-                .bEtr(i) = "1"
+                bEtr(i) = "1"
                 For j = 1 To 5
-                    .bEtr(i - j) = ""
+                    bEtr(i - j) = ""
                 Next
             Else
-                .bEtr(i) = ""
+                bEtr(i) = ""
             End If
 
             i += 1
-            .bEtr(i) = tb79_4a.Text
+            bEtr(i) = tb79_4a.Text
             i += 1
-            .bEtr(i) = tb79_4b.Text
+            bEtr(i) = tb79_4b.Text
             i += 1
-            .bEtr(i) = tb79_4c.Text
+            bEtr(i) = tb79_4c.Text
             i += 1
-            .bEtr(i) = tb79_4d.Text
+            bEtr(i) = tb79_4d.Text
             i += 1
-            .bEtr(i) = .getCB(cb79_4e)
+            bEtr(i) = getCB(cb79_4e)
             i += 1
             If cmd79_4setE.Visible Then
-                .bEtr(i) = "1"
+                bEtr(i) = "1"
                 For j = 1 To 5
-                    .bEtr(i - j) = ""
+                    bEtr(i - j) = ""
                 Next
             Else
-                .bEtr(i) = ""
+                bEtr(i) = ""
             End If
-        End With
     End Sub
 
     Private Sub cmdOK_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles cmdOK.Click

@@ -265,6 +265,9 @@ Public Class frmStart
                 My.Computer.FileSystem.CopyFile(betrDatBak, betrDat, True)
             Catch ex As Exception
             End Try
+            ' The lists show what the restored files hold.
+            schreibeLVWKern(aktKernID)
+            schreibeLVWBetr(aktKernID, aktBetrID)
             MsgBox("Die Datenbank ist auf den Zustand zu Sitzungsbeginn zurückgestellt", MsgBoxStyle.Information, progName)
         Else
             MsgBox("Nichts wurde verändert", MsgBoxStyle.Information, progName)

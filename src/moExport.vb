@@ -9,7 +9,7 @@ Module moExport
     ''' Every field, including the last, is followed by this separator. A pass-through value that
     ''' contains a tab would split into two columns and shift all later ones.
     ''' </summary>
-    Private Const expTrennzeichen As Char = Tab
+    Private Const expTrennzeichen As Char = ControlChars.Tab
     ''' <summary>
     ''' Upper bound of expFeld. VB arrays include the bound, so slots 0 to 573 exist. Slot 0 is
     ''' never written. A step that pushes exportIndex past 573 throws IndexOutOfRangeException.
