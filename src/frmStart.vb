@@ -205,6 +205,8 @@ Public Class frmStart
         ' pass without this prompt.
         If isClosingGewollt = True Then
             ' Abfrage schon durch
+            ' Reset, so the next form's close box is blocked again until a button sets the flag.
+            isClosingGewollt = False
         Else
             ' Closing by the window button is cancelled first. OK ends the whole program at once
             ' with End, and Cancel keeps the window open.

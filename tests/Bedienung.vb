@@ -8,7 +8,16 @@ Imports proBADO2
 ''' Runs the tests the way the program runs: on one thread that owns every form, with the data
 ''' files in a fresh folder, and with the message boxes and dialogs answered from the test.
 ''' </summary>
-Public Module Bedienung
+Module Bedienung
+
+    ''' <summary>
+    ''' The program's default form instances (My.Forms).
+    ''' </summary>
+    Public ReadOnly Property Formulare As proBADO2.My.MyProject.MyForms
+        Get
+            Return proBADO2.My.MyProject.Forms
+        End Get
+    End Property
 
     Private ReadOnly aufträge As New Concurrent.BlockingCollection(Of Action)
     Private faden As Thread
@@ -44,9 +53,8 @@ Public Module Bedienung
     End Sub
 
     Private Sub Zurücksetzen(ByVal kernZeilen() As String, ByVal betrZeilen() As String)
-        Dim forms As Object = proBADO2.My.MyProject.Forms
-        For Each p As PropertyInfo In forms.GetType().GetProperties()
-            If GetType(Form).IsAssignableFrom(p.PropertyType) Then p.SetValue(forms, Nothing)
+        For Each p As PropertyInfo In Formulare.GetType().GetProperties()
+            If GetType(Form).IsAssignableFrom(p.PropertyType) Then p.SetValue(Formulare, Nothing)
         Next
         Dim verz As String = IO.Path.Combine(IO.Path.GetTempPath(), "proBADO2_" & Guid.NewGuid().ToString("N"))
         IO.Directory.CreateDirectory(verz)

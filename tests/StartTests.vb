@@ -19,14 +19,14 @@ Public Class StartTests
         Ausführen({}, {}, Sub()
                               IO.File.Delete(moMain.kernDat)
                               IO.File.Delete(moMain.betrDat)
-                              proBADO2.My.MyProject.Forms.frmStart.Show()
+                              Formulare.frmStart.Show()
                               For Each datei As String In {moMain.kernDat, moMain.betrDat, moMain.kernDatBak, moMain.betrDatBak}
                                   Assert.True(IO.File.Exists(datei), datei)
                               Next
-                              Assert.Equal(0, proBADO2.My.MyProject.Forms.frmStart.lvwKern.Items.Count)
+                              Assert.Equal(0, Formulare.frmStart.lvwKern.Items.Count)
                           End Sub)
         Ausführen(kern, betr, Sub()
-                                  Dim f As frmStart = proBADO2.My.MyProject.Forms.frmStart
+                                  Dim f As frmStart = Formulare.frmStart
                                   f.Show()
                                   Assert.Equal({"00001", "", "Zander", "Anna"}, f.lvwKern.Items(0).SubItems.Cast(Of ListViewItem.ListViewSubItem)().Select(Function(s) s.Text).ToArray())
                                   Assert.Equal("ja", f.lvwKern.Items(1).SubItems(1).Text)
@@ -39,7 +39,7 @@ Public Class StartTests
     <Fact>
     Public Sub Klient_wird_in_der_Liste_und_im_Auswahlfeld_gewählt()
         Ausführen(kern, betr, Sub()
-                                  Dim f As frmStart = proBADO2.My.MyProject.Forms.frmStart
+                                  Dim f As frmStart = Formulare.frmStart
                                   f.Show()
                                   f.lvwKern.Items(1).Selected = True
                                   Assert.Equal("00002", moMain.aktKernID)
@@ -55,7 +55,7 @@ Public Class StartTests
     <Fact>
     Public Sub Spaltenklick_sortiert_und_jeder_weitere_Klick_kehrt_um()
         Ausführen(kern, betr, Sub()
-                                  Dim f As frmStart = proBADO2.My.MyProject.Forms.frmStart
+                                  Dim f As frmStart = Formulare.frmStart
                                   f.Show()
                                   Ereignis(f.lvwKern, "OnColumnClick", New ColumnClickEventArgs(3))
                                   Assert.Equal({"Bert", "Anna"}, Texte(f.lvwKern, 3))
@@ -71,7 +71,7 @@ Public Class StartTests
     <Fact>
     Public Sub Betreuung_und_Klient_mit_seinen_Betreuungen_werden_entfernt_und_Verwerfen_stellt_sie_wieder_her()
         Ausführen(kern, betr, Sub()
-                                  Dim f As frmStart = proBADO2.My.MyProject.Forms.frmStart
+                                  Dim f As frmStart = Formulare.frmStart
                                   f.Show()
                                   f.lvwKern.Items(1).Selected = True
                                   f.lvwBetr.Items(1).Selected = True
@@ -95,7 +95,7 @@ Public Class StartTests
     <Fact>
     Public Sub Ohne_Auswahl_sagt_das_Programm_es_und_ändert_nichts()
         Ausführen(kern, {}, Sub()
-                                Dim f As frmStart = proBADO2.My.MyProject.Forms.frmStart
+                                Dim f As frmStart = Formulare.frmStart
                                 f.Show()
                                 Dim meldungen = Bedienen(Sub()
                                                              f.cmdBetrBearbeiten.PerformClick()
@@ -107,7 +107,7 @@ Public Class StartTests
                                               "Es wurde kein Klient ausgewählt, der entfernt werden könnte"}, meldungen)
                             End Sub)
         Ausführen({}, {}, Sub()
-                              Dim f As frmStart = proBADO2.My.MyProject.Forms.frmStart
+                              Dim f As frmStart = Formulare.frmStart
                               f.Show()
                               Dim meldungen = Bedienen(Sub()
                                                            f.cmdKernBearbeiten.PerformClick()
@@ -122,7 +122,7 @@ Public Class StartTests
     <Fact>
     Public Sub Beenden_fragt_zuerst_über_Knopf_Menü_und_Schließfeld()
         Ausführen(kern, betr, Sub()
-                                  Dim f As frmStart = proBADO2.My.MyProject.Forms.frmStart
+                                  Dim f As frmStart = Formulare.frmStart
                                   f.Show()
                                   Dim meldungen = Bedienen(Sub()
                                                                f.cmdExit.PerformClick()
