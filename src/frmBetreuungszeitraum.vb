@@ -107,7 +107,9 @@ Public Class frmBetreuungszeitraum
                 If moMain.isAusFrmBetr = False Then
                     moMain.isClosingGewollt = True
                     ' The flag is set before closing the start form so that its Closing handler
-                    ' lets it go.
+                    ' lets it go. This dialog has disabled frmStart, and Mono ignores Close on a
+                    ' disabled form, so it is enabled first.
+                    frmStart.Enabled = True
                     frmStart.Close()
                 End If
                 moMain.isClosingGewollt = True

@@ -361,9 +361,10 @@ Partial Class frmHauptdrogen
         Else
             moMain.bEtr(i) = "1"
             ' Walks back from the flag slot and blanks stored answers in the array only. The
-            ' controls on the form still show what was entered.
+            ' controls on the form still show what was entered. The two "Sonstiges" names at 117
+            ' and 116 (offsets 3 and 4) are kept.
             For ii = 1 To 13
-                If ii <> 10 And ii <> 11 Then moMain.bEtr(i - ii) = ""
+                If ii <> 3 And ii <> 4 Then moMain.bEtr(i - ii) = ""
             Next ii
         End If
         i += 1

@@ -381,6 +381,8 @@ Public Class frmStart
         If aktKernID = "" Then
             MsgBox("Bitte vorher einen Klienten auswählen", MsgBoxStyle.Exclamation, progName)
         Else
+            ' frmBetr shows the client's name from kErn, so the client is loaded as for editing.
+            leseKernDatDS(aktKernID)
             'neue (lokale) ID erstellen
             aktBetrID = formatiereID(getMaxBetrID(aktKernID) + 1)
             'bEtr leeren

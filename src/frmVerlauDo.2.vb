@@ -36,6 +36,7 @@ Partial Public Class frmVerlauDo
     Private Sub initFrm()
         ' The window title shows the program name instead of a form-specific caption.
         Me.Text = moMain.progName
+        lblNameKlient.Text = moMain.kErn(2) & " " & moMain.kErn(3) & " - Betreuungszeitraum: " & moMain.bEtr(3) & "-" & moMain.bEtr(4)
 
 
         ' Every pick list begins with an empty entry and "nicht erhoben", so a field can be left

@@ -827,7 +827,7 @@ Partial Class frmVerlauDo
     Private Sub combo49b_leave(ByVal sender As Object, ByVal e As System.EventArgs) Handles combo49b.Leave
         With combo49b
             For i As Integer = 1 To .Items.Count
-                If .Text = .Items(i - 1) Then
+                If .Text = .Items(i - 1).ToString Then
                     Exit Sub
                 End If
             Next

@@ -12,7 +12,7 @@ Partial Public Class frmVerlauDo
         With combo49e
             ' Items is zero-based, hence i - 1. With an empty list only the number check applies.
             For i = 1 To .Items.Count
-                If .Text = .Items(i - 1) Then
+                If .Text = .Items(i - 1).ToString Then
                     Exit Sub
                 End If
             Next i

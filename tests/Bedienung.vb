@@ -21,6 +21,7 @@ Module Bedienung
 
     Private ReadOnly aufträge As New Concurrent.BlockingCollection(Of Action)
     Private faden As Thread
+    Private bedienenAktiv As Boolean
 
     ''' <summary>
     ''' Runs körper on the UI thread after resetting the program's state; kernZeilen and
@@ -39,11 +40,27 @@ Module Bedienung
         Dim fehler As Exception = Nothing
         Using fertig As New ManualResetEventSlim
             aufträge.Add(Sub()
+                             ' A box no step of Bedienen answers is closed and fails the test.
+                             Dim unerwartet As New List(Of String)
+                             Dim wache As New System.Windows.Forms.Timer With {.Interval = 2000}
+                             AddHandler wache.Tick, Sub()
+                                                        If bedienenAktiv Then Exit Sub
+                                                        For Each f As Form In Application.OpenForms.Cast(Of Form)().ToList()
+                                                            If f.Modal AndAlso f.Visible Then
+                                                                unerwartet.Add(f.Text & ": " & Meldungstext(f))
+                                                                f.DialogResult = DialogResult.Cancel
+                                                            End If
+                                                        Next
+                                                    End Sub
                              Try
+                                 wache.Start()
                                  Zurücksetzen(kernZeilen, betrZeilen)
                                  körper()
+                                 Assert.Empty(unerwartet)
                              Catch ex As Exception
                                  fehler = ex
+                             Finally
+                                 wache.Dispose()
                              End Try
                              fertig.Set()
                          End Sub)
@@ -91,7 +108,7 @@ Module Bedienung
                                      erledigt.Add(f)
                                      Dim schritt As Object = If(offen.Count > 0, offen.Dequeue(), DialogResult.OK)
                                      If f.GetType().Name = "MessageBoxForm" Then
-                                         texte.Add(CStr(f.GetType().GetField("msgbox_text", BindingFlags.NonPublic Or BindingFlags.Instance).GetValue(f)))
+                                         texte.Add(Meldungstext(f))
                                          f.DialogResult = CType(schritt, DialogResult)
                                      Else
                                          f.BeginInvoke(DirectCast(schritt, Action(Of Form)), f)
@@ -99,13 +116,44 @@ Module Bedienung
                                  Next
                              End Sub
         uhr.Start()
+        bedienenAktiv = True
         Try
             aktion()
         Finally
+            bedienenAktiv = False
             uhr.Dispose()
         End Try
         Assert.Empty(offen)
         Return texte
+    End Function
+
+    Private Function Meldungstext(ByVal f As Form) As String
+        Dim feld As FieldInfo = f.GetType().GetField("msgbox_text", BindingFlags.NonPublic Or BindingFlags.Instance)
+        If feld Is Nothing Then Return f.Name
+        Return CStr(feld.GetValue(f))
+    End Function
+
+    ''' <summary>
+    ''' A step of Bedienen that works a modal dialog of type T.
+    ''' </summary>
+    Public Function ImDialog(Of T As Form)(ByVal schritt As Action(Of T)) As Action(Of Form)
+        Return Sub(f As Form) schritt(DirectCast(f, T))
+    End Function
+
+    ''' <summary>
+    ''' Opens the care period selected in frmStart (the first one of the first client) in frmBetr.
+    ''' </summary>
+    Public Function ÖffneBetreuung() As frmBetr
+        Formulare.frmStart.Show()
+        Formulare.frmStart.cmdBetrBearbeiten.PerformClick()
+        Return Formulare.frmBetr
+    End Function
+
+    ''' <summary>
+    ''' Field n of the first line of betreuungenDat.txt.
+    ''' </summary>
+    Public Function Feld(ByVal n As Integer) As String
+        Return moMain.getDSPara(Zeilen(moMain.betrDat)(0), n)
     End Function
 
     ''' <summary>
