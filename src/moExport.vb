@@ -153,12 +153,14 @@ Module moExport
             expFeld(exportIndex) = "-88"
         ElseIf m = "außerhalb Hamburg" Then
             expFeld(exportIndex) = "1"
-        ElseIf m = "ohne festern Wohnsitz" Then
+        ElseIf m = "ohne festen Wohnsitz" Then
             expFeld(exportIndex) = "2"
         Else
             ' Looks the text up in the parallel arrays stadtTeilText and stadtTeilCode of
             ' frmExport. The first match wins and its code at the same index is exported.
-            For i = 1 To frmExport.stadtTeilCode.Length
+            ' expFeld keeps the previous line's values, so the slot is cleared before the lookup.
+            expFeld(exportIndex) = ""
+            For i = 1 To frmExport.stadtTeilCode.Length - 1
                 If m = frmExport.stadtTeilText(i) Then
                     expFeld(exportIndex) = frmExport.stadtTeilCode(i)
                     Exit For

@@ -127,6 +127,44 @@ Module moMain
     End Function
 
     ''' <summary>
+    ''' The anonymous case code of the HIV report: third letter and letter count of the first name,
+    ''' the same of the last name, then sex and birth year coded as moExport.getExportDS codes them.
+    ''' </summary>
+    Public Function getHIVCode(ByVal nachname As String, ByVal vorname As String, ByVal geschlecht As String, ByVal geburtsdatum As String) As String
+        Dim code As String = getHIVNamensteil(vorname) & getHIVNamensteil(nachname)
+        Select Case geschlecht
+            Case "männlich"
+                code &= "1"
+            Case "weiblich"
+                code &= "2"
+            Case "nicht erhoben"
+                code &= "-88"
+            Case ""
+                code &= "-99"
+            Case Else
+                code &= "FEHLER"
+        End Select
+        If geburtsdatum = "unbekannt" Then
+            Return code & "-88"
+        ElseIf geburtsdatum = "" Then
+            Return code & "-99"
+        End If
+        Return code & Mid(geburtsdatum, 7, 4)
+    End Function
+
+    ''' <summary>
+    ''' Only the first part of a double name counts; umlauts are written out (Ä = AE) and so count as
+    ''' two letters; a count above 9 is written 0.
+    ''' </summary>
+    Private Function getHIVNamensteil(ByVal name As String) As String
+        Dim teil As String = UCase(Trim(name)).Split("-"c, " "c)(0)
+        teil = teil.Replace("Ä", "AE").Replace("Ö", "OE").Replace("Ü", "UE").Replace("ß", "SS")
+        Dim anzahl As Integer = teil.Length
+        If anzahl > 9 Then anzahl = 0
+        Return Mid(teil, 3, 1) & anzahl
+    End Function
+
+    ''' <summary>
     ''' The line of kernID (and betrID, where it is not "") or Nothing.
     ''' </summary>
     Private Function findeZeile(ByVal datei As String, ByVal kernID As String, ByVal betrID As String) As String
