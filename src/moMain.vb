@@ -39,18 +39,22 @@ Module moMain
     End Function
 
     Public Sub leseKernDatDS(ByVal kernID As String)
-        Dim zeile As String = findeZeile(kernDat, kernID, "")
-        If zeile Is Nothing Then Exit Sub
-        For i As Integer = 1 To 45
-            kErn(i) = getDSPara(zeile, i)
-        Next
+        leseFelder(findeZeile(kernDat, kernID, ""), kErn)
     End Sub
 
     Public Sub leseBetrDatDS(ByVal kernID As String, ByVal betrID As String)
-        Dim zeile As String = findeZeile(betrDat, kernID, betrID)
+        leseFelder(findeZeile(betrDat, kernID, betrID), bEtr)
+    End Sub
+
+    ''' <summary>
+    ''' Fills ziel(1) onwards with the fields of zeile, "" past its end; Nothing leaves ziel as it is.
+    ''' The line is split once, not once per field as getDSPara would.
+    ''' </summary>
+    Private Sub leseFelder(ByVal zeile As String, ByVal ziel() As String)
         If zeile Is Nothing Then Exit Sub
-        For i As Integer = 1 To 531
-            bEtr(i) = getDSPara(zeile, i)
+        Dim felder() As String = zeile.Split(Trennzeichen)
+        For i As Integer = 1 To ziel.Length - 1
+            If i <= felder.Length Then ziel(i) = felder(i - 1) Else ziel(i) = ""
         Next
     End Sub
 
