@@ -116,9 +116,9 @@ Public Class frmExport
         Dim datenSatz As String
         Dim hivCode As String
         Dim dsKern As String
-        Dim sr As System.IO.StreamReader
-        Dim swExp As System.IO.StreamWriter
-        Dim swRep As System.IO.StreamWriter
+        Dim sr As System.IO.StreamReader = Nothing
+        Dim swExp As System.IO.StreamWriter = Nothing
+        Dim swRep As System.IO.StreamWriter = Nothing
         Dim regNr As String
         Dim datumErst As String
         Dim datumBeend As String
@@ -128,6 +128,7 @@ Public Class frmExport
         Dim zaehler As Integer
         Dim repKopfFeld() As String
 
+        Try
         'Betreuungsdaten lesen
         sr = New StreamReader(moMain.betrDat, moMain.enc)
         dsKern = ""
@@ -164,6 +165,9 @@ Public Class frmExport
                         End If
                     Loop
                     sr2.Close()
+                    If Not isGefunden Then
+                        dsKern = ""
+                    End If
                     hivCode = moMain.getHIVCode(moMain.getDSPara(dsKern, 3), moMain.getDSPara(dsKern, 2), moMain.getDSPara(dsKern, 33), moMain.getDSPara(dsKern, 34))
                     ' The counter starts at 0, so the first case of facility 007 in 2023 gets
                     ' "007.0000/23". Numbers above 9999 get more digits, because padding never
@@ -224,11 +228,13 @@ Public Class frmExport
             swRep.WriteLine(repKopfFeld(i))
         Next
 
-        swExp.Close()
-        swRep.Close()
-        sr.Close()
         ' The Integer count is returned as text.
         Return zaehler
+        Finally
+            If swExp IsNot Nothing Then swExp.Close()
+            If swRep IsNot Nothing Then swRep.Close()
+            If sr IsNot Nothing Then sr.Close()
+        End Try
     End Function
 
     Private Function getNullaufgefüllt(ByVal wert As String, ByVal stellen As Integer) As String
