@@ -95,12 +95,13 @@ Public Class frmImport
         Dim srKern As New System.IO.StreamReader(qKernDat, moMain.enc)
         Dim dsKern As String
         Dim dsBetr As String
-        Dim srBetr As System.IO.StreamReader
+        Dim srBetr As System.IO.StreamReader = Nothing
         Dim grund As String
         Dim anzBetr As Integer
         Dim anzKern As Integer
 
         ' ges. Datei einlesen
+        Try
         srBetr = New System.IO.StreamReader(qBetrDat, moMain.enc)
         ' An empty core file skips the loop, closes both readers and reports zero counts.
         While srKern.Peek <> -1
@@ -127,8 +128,10 @@ Public Class frmImport
 
         End While ' lesen kernDat
 
-        srBetr.Close()
-        srKern.Close()
+        Finally
+            If srBetr IsNot Nothing Then srBetr.Close()
+            srKern.Close()
+        End Try
 
         MsgBox("Import abgeschlossen" & vbCr _
                & "anzKernDS: " & anzKern & "; anzBetrDS: " & anzBetr, MsgBoxStyle.Information, moMain.progName)
