@@ -309,7 +309,9 @@ Public Class frmStart
         Next
         ' Selecting the item raises SelectedIndexChanged, which runs sTeuerung and reloads the
         ' care periods of that client.
-        lvwKern.Items(zeiER).Selected = True
+        If zeiER < lvwKern.Items.Count Then
+            lvwKern.Items(zeiER).Selected = True
+        End If
     End Sub
     Private Sub cmdKernNeu_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles cmdKernNeu.Click
         Dim zeiER As Integer
