@@ -329,6 +329,8 @@ Module moExport
                     expFeld(exportIndex) = "26"
                 Case ""
                     expFeld(exportIndex) = "-99"
+                Case Else
+                    expFeld(exportIndex) = "FEHLER"
             End Select
         Next
 
@@ -352,6 +354,8 @@ Module moExport
                 expFeld(exportIndex) = "8"
             Case ""
                 expFeld(exportIndex) = "-99"
+            Case Else
+                expFeld(exportIndex) = "FEHLER"
         End Select
 
         exportIndex += 1
@@ -362,6 +366,8 @@ Module moExport
                 expFeld(exportIndex) = "0"
             Case ""
                 expFeld(exportIndex) = "-99"
+            Case Else
+                expFeld(exportIndex) = "FEHLER"
         End Select
 
         exportIndex += 1
