@@ -47,11 +47,11 @@ Module moMain
     End Sub
 
     ''' <summary>
-    ''' Fills ziel(1) onwards with the fields of zeile, "" past its end; Nothing leaves ziel as it is.
+    ''' Fills ziel(1) onwards with the fields of zeile, "" past its end; Nothing (no such line) empties ziel.
     ''' The line is split once, not once per field as getDSPara would.
     ''' </summary>
     Private Sub leseFelder(ByVal zeile As String, ByVal ziel() As String)
-        If zeile Is Nothing Then Exit Sub
+        If zeile Is Nothing Then zeile = ""
         Dim felder() As String = zeile.Split(Trennzeichen)
         For i As Integer = 1 To ziel.Length - 1
             If i <= felder.Length Then ziel(i) = felder(i - 1) Else ziel(i) = ""
