@@ -78,6 +78,26 @@ Public Class ExportTests
     End Sub
 
     <Fact>
+    Public Sub Betreuung_ohne_Klientenzeile_und_unbekannte_Diagnosen_übernehmen_nichts_aus_der_Zeile_davor()
+        Dim zwei() As String = {
+            Zeile(531, 1, "00001", 2, "00001", 3, "01.02.2023", 4, "offen", 146, "schädlicher Gebrauch", 155, "Anorexia nervosa", 156, "pathologisches Glücksspiel"),
+            Zeile(531, 1, "00009", 2, "00001", 3, "01.02.2023", 4, "offen", 146, "Missbrauch", 155, "Magersucht", 156, "ja")}
+        Ausführen({kern(0)}, zwei, Sub()
+                                       Dim x As frmExport = ÖffneExport()
+                                       x.comboEinrichtungsnummer.Text = "007"
+                                       x.comboExpJahr.Text = "2023"
+                                       Assert.Equal({"Export erfolgreich erstellt" & vbCr & "(2 Datensätze)"}, Bedienen(Sub() x.cmdOK.PerformClick()))
+                                       Dim verz As String = moMain.workVerz & "Export2023vom" & Date.Today.ToString("ddMMyyyy") & "\"
+                                       Dim e() As String = Zeilen(verz & "E2023007.txt")
+                                       Dim namen() As String = e(0).Split(CChar(vbTab))
+                                       Dim spalten = {"kErn_33", "kErn_35", "bEtr_146", "bEtr_155", "bEtr_156"}.Select(Function(n) Array.IndexOf(namen, n))
+                                       Assert.Equal({"1", "411", "10", "0", "0"}, spalten.Select(Function(s) e(1).Split(CChar(vbTab))(s)).ToArray())
+                                       Assert.Equal({"-99", "-99", "FEHLER", "FEHLER", "FEHLER"}, spalten.Select(Function(s) e(2).Split(CChar(vbTab))(s)).ToArray())
+                                       Assert.Equal("007.0001/23-00-99-99", Zeilen(verz & "R2023007.txt").Last())
+                                   End Sub)
+    End Sub
+
+    <Fact>
     Public Sub HIV_Code_aus_dritten_Buchstaben_Namenslängen_Geschlecht_und_Geburtsjahr()
         Assert.Equal("E5E711980", moMain.getHIVCode("Müller", "Jörg", "männlich", "15.03.1980"))
         Assert.Equal("N4Y521990", moMain.getHIVCode("Meyer-Lüdenscheidt", "Hans-Peter", "weiblich", "01.01.1990"))
