@@ -1,4 +1,0 @@
-Partial Class frmVerlauDo
-    Inherits System.Windows.Forms.Form
-
-End Class
