@@ -123,7 +123,6 @@ Public Class frmExport
         Dim datumErst As String
         Dim datumBeend As String
         Dim datum As String
-        Dim teilText As String
         Dim isGefunden As Boolean
         Dim zaehler As Integer
         Dim repKopfFeld() As String
@@ -161,7 +160,6 @@ Public Class frmExport
                         If moMain.getDSPara(dsKern, 1) = moMain.getDSPara(datenSatz, 1) Then
                             'RegNr in Kerndaten gefunden:
                             isGefunden = True
-                            dsKern = dsKern
                         End If
                     Loop
                     sr2.Close()
