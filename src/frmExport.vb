@@ -122,7 +122,7 @@ Public Class frmExport
         Dim regNr As String
         Dim datumErst As String
         Dim datumBeend As String
-        Dim datum As String
+        Dim kopfZeile As String
         Dim isGefunden As Boolean
         Dim zaehler As Integer
         Dim repKopfFeld() As String
@@ -180,39 +180,39 @@ Public Class frmExport
         Loop
 
         repKopfFeld(1) = "BADO " & jahr
-        datum = "Einrichtung: "
+        kopfZeile = "Einrichtung: "
         If tbBeratungsstelle.Text <> "" Then
-            datum = datum & tbBeratungsstelle.Text & ", "
+            kopfZeile = kopfZeile & tbBeratungsstelle.Text & ", "
         Else
-            datum = datum & "<Name nicht angegeben>, "
+            kopfZeile = kopfZeile & "<Name nicht angegeben>, "
         End If
         If tbStraße.Text <> "" Then
-            datum = datum & tbStraße.Text & ", "
+            kopfZeile = kopfZeile & tbStraße.Text & ", "
         Else
-            datum = datum & "<Straße nicht angegeben>, "
+            kopfZeile = kopfZeile & "<Straße nicht angegeben>, "
         End If
         If tbOrt.Text <> "" Then
-            datum = datum & tbOrt.Text
+            kopfZeile = kopfZeile & tbOrt.Text
         Else
-            datum = datum & "<Ort nicht angegeben>"
+            kopfZeile = kopfZeile & "<Ort nicht angegeben>"
         End If
 
-        repKopfFeld(2) = datum
+        repKopfFeld(2) = kopfZeile
 
 
-        datum = "erstellt von: "
+        kopfZeile = "erstellt von: "
         If tbBearbeiter.Text <> "" Then
-            datum = datum & tbBearbeiter.Text & ", "
+            kopfZeile = kopfZeile & tbBearbeiter.Text & ", "
         Else
-            datum = datum & "<Bearbeiter nicht angegeben>, "
+            kopfZeile = kopfZeile & "<Bearbeiter nicht angegeben>, "
         End If
         If tbTelefonnummer.Text <> "" Then
-            datum = datum & tbTelefonnummer.Text
+            kopfZeile = kopfZeile & tbTelefonnummer.Text
         Else
-            datum = datum & "<Telefonnummer nicht angegeben>"
+            kopfZeile = kopfZeile & "<Telefonnummer nicht angegeben>"
         End If
 
-        repKopfFeld(3) = datum
+        repKopfFeld(3) = kopfZeile
 
 
         repKopfFeld(4) = "am: " & Date.Today

@@ -78,7 +78,7 @@ Public Class frmStart
 
     Private Sub schreibeLVWKern(ByVal kernID As String)
         Dim zeiL As String
-        Dim hEader As String
+        Dim klientID As String
         Dim anzahL As Integer
         Dim zeiER As Integer
         Dim kernDatString As New System.IO.StreamReader(kernDat, enc)
@@ -88,10 +88,10 @@ Public Class frmStart
         comboKlientenAuswählen.Items.Clear()
         Do While kernDatString.Peek() <> -1
             zeiL = kernDatString.ReadLine()
-            hEader = getDSPara(zeiL, 1)
+            klientID = getDSPara(zeiL, 1)
             ' Column order is ID, open flag, field 3, field 2, matching the headers ID, OFFEN,
             ' Nachname, Vorname.
-            lvw.Items.Add(New ListViewItem(New String() {hEader, getKlientHatOffeneBetreuung(hEader), getDSPara(zeiL, 3), getDSPara(zeiL, 2)}))
+            lvw.Items.Add(New ListViewItem(New String() {klientID, getKlientHatOffeneBetreuung(klientID), getDSPara(zeiL, 3), getDSPara(zeiL, 2)}))
 
             ' cmdKlientenAuswählen reads the ID back from the end of this text, so the "(id:...)"
             ' suffix must stay last.
